@@ -8,6 +8,10 @@ Partial Public Class principal
     ''' Holds the address of the feed most recently loaded by Button9_Click.
     ''' </summary>
     Dim mRssUrl As String
+    Dim listadorss As New List(Of String)
+    Dim listadotitulo As New List(Of String)
+    Dim listadolink As New List(Of String)
+    Dim linkrss, link, titulo As String
 
     Private Sub PauseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PauseToolStripMenuItem.Click
         ' Play/pause acts only in the Paused or Playing state. In any other state, such as
