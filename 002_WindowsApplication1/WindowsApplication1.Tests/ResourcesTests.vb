@@ -1,3 +1,6 @@
+' The forms keep their lists in files beside the program, so the tests take turns.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Class ResourcesTests
 
     <Fact>
