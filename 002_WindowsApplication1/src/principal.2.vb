@@ -98,38 +98,7 @@ Partial Public Class principal
 
             ' Every stored feed is downloaded one after another on the UI thread during Load, so
             ' the window appears only after all feeds have been fetched.
-            For i As Integer = 0 To listadorss.Count - 1
-                linkrss = listadorss(i)
-                link = listadolink(i)
-                mRssUrl = linkrss
-                titulo = listadotitulo(i)
-                Dim doc As New Xml.XmlDocument
-                Dim xpn As Xml.XPath.XPathNavigator
-                Dim xpni As Xml.XPath.XPathNodeIterator
-
-                Dim settings As New Xml.XmlReaderSettings
-                ' With Ignore, feeds that carry a DOCTYPE still load; the default setting,
-                ' Prohibit, would throw on them.
-                settings.DtdProcessing = Xml.DtdProcessing.Ignore
-                Dim reader As Xml.XmlReader = Xml.XmlReader.Create(mRssUrl, settings)
-                doc.Load(reader)
-                reader.Close()
-                xpn = doc.CreateNavigator
-                ' Only the RSS 2.0 layout matches here. A feed with any other root still gets its
-                ' title node, but with no headlines under it.
-                xpni = xpn.Select("/rss/channel/item/title")
-
-                ' Headlines are attached to the last root node, so the title must be added before
-                ' the loop fills it.
-                TreeView1.Nodes.Add(titulo)
-                While xpni.MoveNext
-                    Dim xpn1 As Xml.XPath.XPathNavigator
-                    Dim strT As String
-                    xpn1 = xpni.Current
-                    strT = xpn1.Value
-                    TreeView1.Nodes.Item(TreeView1.Nodes.Count - 1).Nodes.Add(strT)
-                End While
-            Next
+            cargarrss()
 
 
             ' The timer and PictureBox35 are enabled only when linkrss.txt existed at startup.
@@ -138,6 +107,44 @@ Partial Public Class principal
 
         End If
     End Function
+
+
+    ' Timer1 and PictureBox35 reload every followed feed, so the tree is rebuilt, not appended to.
+    Private Sub cargarrss() Handles Timer1.Tick, PictureBox35.Click
+        TreeView1.Nodes.Clear()
+        For i As Integer = 0 To listadorss.Count - 1
+            linkrss = listadorss(i)
+            link = listadolink(i)
+            mRssUrl = linkrss
+            titulo = listadotitulo(i)
+            Dim doc As New Xml.XmlDocument
+            Dim xpn As Xml.XPath.XPathNavigator
+            Dim xpni As Xml.XPath.XPathNodeIterator
+
+            Dim settings As New Xml.XmlReaderSettings
+            ' With Ignore, feeds that carry a DOCTYPE still load; the default setting,
+            ' Prohibit, would throw on them.
+            settings.DtdProcessing = Xml.DtdProcessing.Ignore
+            Dim reader As Xml.XmlReader = Xml.XmlReader.Create(mRssUrl, settings)
+            doc.Load(reader)
+            reader.Close()
+            xpn = doc.CreateNavigator
+            ' Only the RSS 2.0 layout matches here. A feed with any other root still gets its
+            ' title node, but with no headlines under it.
+            xpni = xpn.Select("/rss/channel/item/title")
+
+            ' Headlines are attached to the last root node, so the title must be added before
+            ' the loop fills it.
+            TreeView1.Nodes.Add(titulo)
+            While xpni.MoveNext
+                Dim xpn1 As Xml.XPath.XPathNavigator
+                Dim strT As String
+                xpn1 = xpni.Current
+                strT = xpn1.Value
+                TreeView1.Nodes.Item(TreeView1.Nodes.Count - 1).Nodes.Add(strT)
+            End While
+        Next
+    End Sub
 
 
     Private Sub principal_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
