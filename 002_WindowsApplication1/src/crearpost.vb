@@ -187,4 +187,134 @@ Partial Public Class crearpost
         tamaño.Show(MousePosition.X, MousePosition.Y)
     End Sub
 
+    Private Sub ToolStripButton16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton16.Click
+        color.Show(MousePosition.X, MousePosition.Y)
+    End Sub
+
+    Private Sub ToolStripButton17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton17.Click
+        letra.Show(MousePosition.X, MousePosition.Y)
+    End Sub
+
+    Private Sub RojoOscuroToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RojoOscuroToolStripMenuItem.Click
+        RichTextBox1.SelectedText = "[color=darkred]" & RichTextBox1.SelectedText & "[/color]"
+    End Sub
+
+    Private Sub RojoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RojoToolStripMenuItem.Click
+        RichTextBox1.SelectedText = "[color=red]" & RichTextBox1.SelectedText & "[/color]"
+    End Sub
+
+    Private Sub NaranjaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NaranjaToolStripMenuItem.Click
+        RichTextBox1.SelectedText = "[color=orange]" & RichTextBox1.SelectedText & "[/color]"
+    End Sub
+
+    Private Sub MarronToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MarronToolStripMenuItem.Click
+        RichTextBox1.SelectedText = "[color=brown]" & RichTextBox1.SelectedText & "[/color]"
+    End Sub
+
+    Private Sub AmarilloToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AmarilloToolStripMenuItem.Click
+        RichTextBox1.SelectedText = "[color=yellow]" & RichTextBox1.SelectedText & "[/color]"
+    End Sub
+
+    Private Sub VerdeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VerdeToolStripMenuItem.Click
+        RichTextBox1.SelectedText = "[color=green]" & RichTextBox1.SelectedText & "[/color]"
+    End Sub
+
+    Private Sub OlivaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OlivaToolStripMenuItem.Click
+        RichTextBox1.SelectedText = "[color=olive]" & RichTextBox1.SelectedText & "[/color]"
+    End Sub
+
+    Private Sub CyanToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CyanToolStripMenuItem.Click
+        RichTextBox1.SelectedText = "[color=cyan]" & RichTextBox1.SelectedText & "[/color]"
+    End Sub
+
+    Private Sub AzulToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AzulToolStripMenuItem.Click
+        RichTextBox1.SelectedText = "[color=blue]" & RichTextBox1.SelectedText & "[/color]"
+    End Sub
+
+    Private Sub AzulOscuroToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AzulOscuroToolStripMenuItem.Click
+        RichTextBox1.SelectedText = "[color=darkblue]" & RichTextBox1.SelectedText & "[/color]"
+    End Sub
+
+    Private Sub IndigoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IndigoToolStripMenuItem.Click
+        RichTextBox1.SelectedText = "[color=indigo]" & RichTextBox1.SelectedText & "[/color]"
+    End Sub
+
+    Private Sub VioletaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VioletaToolStripMenuItem.Click
+        RichTextBox1.SelectedText = "[color=violet]" & RichTextBox1.SelectedText & "[/color]"
+    End Sub
+
+    Private Sub NegroToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NegroToolStripMenuItem.Click
+        RichTextBox1.SelectedText = "[color=black]" & RichTextBox1.SelectedText & "[/color]"
+    End Sub
+
+    Private Sub ArialToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ArialToolStripMenuItem.Click
+        RichTextBox1.SelectedText = "[font=Arial]" & RichTextBox1.SelectedText & "[/font]"
+    End Sub
+
+    Private Sub CourierNewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CourierNewToolStripMenuItem.Click
+        RichTextBox1.SelectedText = "[font=Courier New]" & RichTextBox1.SelectedText & "[/font]"
+    End Sub
+
+    Private Sub GeorgiaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GeorgiaToolStripMenuItem.Click
+        RichTextBox1.SelectedText = "[font=Georgia]" & RichTextBox1.SelectedText & "[/font]"
+    End Sub
+
+    Private Sub TimesNewRomanToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimesNewRomanToolStripMenuItem.Click
+        RichTextBox1.SelectedText = "[font=Times New Roman]" & RichTextBox1.SelectedText & "[/font]"
+    End Sub
+
+    Private Sub VerdanaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VerdanaToolStripMenuItem.Click
+        RichTextBox1.SelectedText = "[font=Verdana]" & RichTextBox1.SelectedText & "[/font]"
+    End Sub
+
+    Private Sub TrebuchetMSToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrebuchetMSToolStripMenuItem.Click
+        RichTextBox1.SelectedText = "[font=Trebuchet MS]" & RichTextBox1.SelectedText & "[/font]"
+    End Sub
+
+    Private Sub LucidaSansToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LucidaSansToolStripMenuItem.Click
+        RichTextBox1.SelectedText = "[font=Lucida Sans]" & RichTextBox1.SelectedText & "[/font]"
+    End Sub
+
+    Private Sub ComicSansToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComicSansToolStripMenuItem.Click
+        RichTextBox1.SelectedText = "[font=Comic Sans MS]" & RichTextBox1.SelectedText & "[/font]"
+    End Sub
+
+    Private Sub PictureBox7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox7.Click, PictureBox12.Click, PictureBox29.Click, PictureBox43.Click, PictureBox44.Click, PictureBox45.Click, PictureBox46.Click, PictureBox47.Click, PictureBox48.Click, PictureBox49.Click, PictureBox50.Click, PictureBox51.Click, PictureBox52.Click, PictureBox53.Click, PictureBox54.Click, PictureBox55.Click, PictureBox56.Click, PictureBox57.Click, PictureBox58.Click, PictureBox59.Click, PictureBox60.Click, PictureBox61.Click
+        ' Tag holds the name of the smiley's image in My.Resources.
+        RichTextBox1.SelectedText = ":" & sender.Tag & ":"
+    End Sub
+
+    Private Sub NuevoToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NuevoToolStripButton.Click
+        RichTextBox1.Clear()
+    End Sub
+
+    Private Sub AbrirToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AbrirToolStripButton.Click
+        If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            RichTextBox1.Text = My.Computer.FileSystem.ReadAllText(OpenFileDialog1.FileName)
+        End If
+    End Sub
+
+    Private Sub GuardarToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuardarToolStripButton.Click
+        If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            My.Computer.FileSystem.WriteAllText(SaveFileDialog1.FileName, RichTextBox1.Text, False)
+        End If
+    End Sub
+
+    Private Sub CortarToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CortarToolStripButton.Click
+        RichTextBox1.Cut()
+    End Sub
+
+    Private Sub CopiarToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopiarToolStripButton.Click
+        RichTextBox1.Copy()
+    End Sub
+
+    Private Sub PegarToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PegarToolStripButton.Click
+        ' A post is plain BBCode text, so only the clipboard's text is pasted, not its formatting.
+        RichTextBox1.Paste(DataFormats.GetFormat(DataFormats.Text))
+    End Sub
+
+    Private Sub RichTextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RichTextBox1.TextChanged
+        caracteres.Text = "Caracteres: " & RichTextBox1.TextLength
+    End Sub
+
 End Class
