@@ -3,7 +3,7 @@ Partial Public Class principal
     Inherits System.Windows.Forms.Form
 
     'paneles de usuario
-    Dim menuser As Boolean
+    Dim menuser As Boolean = True
     ''' <summary>
     ''' Holds the address of the feed most recently loaded by Button9_Click.
     ''' </summary>
@@ -690,6 +690,27 @@ Partial Public Class principal
             listadorss.Add(linkrss)
             listadolink.Add(link)
             listadotitulo.Add(titulo)
+        End If
+    End Sub
+
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
+        ' Opens the page chosen in ComboBox1 for the name in TextBox1, with the addresses of the
+        ' friends-list pictures (PictureBox31, 32 and 33). An empty name or no choice opens nothing.
+        If TextBox1.Text <> "" Then
+            Dim mp As New Process
+            With mp
+                Select Case ComboBox1.SelectedIndex
+                    Case 0
+                        .StartInfo.FileName = "http://foro.example/index.php?action=profile;user=" & TextBox1.Text & ";sa=post"
+                    Case 1
+                        .StartInfo.FileName = "http://foro.example/index.php?action=imagenes&usuario=" & TextBox1.Text
+                    Case 2
+                        .StartInfo.FileName = "http://foro.example/index.php?action=pm;sa=send;to=" & TextBox1.Text
+                    Case Else
+                        Exit Sub
+                End Select
+                .Start()
+            End With
         End If
     End Sub
 
