@@ -35,7 +35,7 @@ Public Class PrincipalTests
         Return File.ReadAllLines(record)
     End Function
 
-    Private Shared Sub ClickOn(c As Control)
+    Friend Shared Sub ClickOn(c As Control)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
     End Sub
 
