@@ -11,23 +11,6 @@ Public Class CrearpostTests
         Return f
     End Function
 
-    ' Answers the next modal window (an InputBox or a file dialog): types text into its TextBox,
-    ' if it has one, and accepts it; with Nothing it closes the window instead.
-    Private Shared Sub Answer(text As String)
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(w) w.Modal)
-                               If box Is Nothing Then Return
-                               t.Dispose()
-                               If text Is Nothing Then box.Close() : Return
-                               For Each c In box.Controls.OfType(Of TextBox)()
-                                   c.Text = text
-                               Next
-                               box.AcceptButton.PerformClick()
-                           End Sub
-        t.Start()
-    End Sub
-
     Private Shared Function TempFile() As String
         Return Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".txt")
     End Function
@@ -98,7 +81,6 @@ Public Class CrearpostTests
 
     <Fact>
     Public Sub EverySmileyPutsItsCodeAtTheCaretReplacingTheSelection()
-        Dim click = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
         Using f = Editor("")
             Dim smileys = f.Controls.OfType(Of PictureBox)().ToList()
             Assert.Equal(22, smileys.Select(Function(p) p.Tag).Distinct().Count())
@@ -106,7 +88,7 @@ Public Class CrearpostTests
                 Assert.NotNull(WindowsApplication1.My.Resources.ResourceManager.GetObject(p.Tag))
                 f.RichTextBox1.Text = "hola mundo"
                 f.RichTextBox1.Select(5, 5)
-                click.Invoke(p, {EventArgs.Empty})
+                ClickOn(p)
                 Assert.Equal("hola :" & p.Tag & ":", f.RichTextBox1.Text)
             Next
         End Using

@@ -48,7 +48,7 @@ Public Class FollowedPostsTests
             form.Show()
             Follow(form, "http://foro.example/index.php?topic=1234", "Post")
             IO.File.AppendAllText(data, "1234" & vbTab & "Nuevo" & vbLf)
-            PrincipalTests.ClickOn(form.PictureBox35)
+            ClickOn(form.PictureBox35)
             Assert.Equal("Post: Muy bueno, Nuevo", Tree(form))
             IO.File.AppendAllText(data, "1234" & vbTab & "Otro" & vbLf)
             GetType(Timer).GetMethod("OnTick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(form.Timer1, {EventArgs.Empty})

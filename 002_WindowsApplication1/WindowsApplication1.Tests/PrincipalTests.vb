@@ -35,27 +35,6 @@ Public Class PrincipalTests
         Return File.ReadAllLines(record)
     End Function
 
-    Friend Shared Sub ClickOn(c As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
-    End Sub
-
-    ' Answers the next modal dialog (InputBox or MsgBox) as a user would: types the text, presses OK.
-    Private Shared Sub Answer(text As String)
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick,
-            Sub()
-                Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
-                If dialog Is Nothing Then Return
-                t.Stop()
-                Dim all = dialog.Controls.Cast(Of Control)()
-                For Each box In all.OfType(Of TextBox)()
-                    box.Text = text
-                Next
-                all.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
-            End Sub
-        t.Start()
-    End Sub
-
     <Fact>
     Public Sub StartShowsTheWindowWithTheSavedFriends()
         File.WriteAllLines(users, {"ana", "beto"})
