@@ -13,7 +13,7 @@ Namespace AxWMPLib
         Inherits System.Windows.Forms.Control
 
         Private mURL As String
-        Public ReadOnly Property Ctlcontrols As New Controls(Me)
+        Public ReadOnly Property Ctlcontrols As New PlayerControls(Me)
         Public Property playState As WMPLib.WMPPlayState
 
         ' Setting the address starts playing it.
@@ -27,7 +27,7 @@ Namespace AxWMPLib
             End Set
         End Property
 
-        Public Class Controls
+        Public Class PlayerControls
             Private ReadOnly player As AxWindowsMediaPlayer
 
             Friend Sub New(ByVal player As AxWindowsMediaPlayer)
