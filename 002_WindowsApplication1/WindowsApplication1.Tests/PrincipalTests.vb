@@ -164,8 +164,9 @@ Public Class PrincipalTests
         form.MostrarToolStripMenuItem.PerformClick()
         Assert.Equal({True, False}, {form.Visible, form.NotifyIcon1.Visible})
         form.ListBox1.Items.Add("ana")
+        Minimize()
         form.SalirToolStripMenuItem.PerformClick()
-        Assert.True(form.IsDisposed)
+        Assert.Equal({True, False}, {form.IsDisposed, form.NotifyIcon1.Visible})
         Assert.Equal({"ana"}, File.ReadAllLines(users))
     End Sub
 

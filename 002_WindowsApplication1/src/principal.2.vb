@@ -235,6 +235,7 @@ Partial Public Class principal
 
     Private Sub SalirToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalirToolStripMenuItem.Click
 
+        NotifyIcon1.Visible = False
         ' Close raises FormClosing, so exiting from the tray also saves both lists.
         Me.Close()
     End Sub
