@@ -39,6 +39,11 @@ Public Class FollowedPostsTests
             Follow(form, "http://foro.example/index.php?topic=1234", "Segundo")
             Assert.Equal("Primero: Buen aporte, Gracias | Segundo: Muy bueno", Tree(form))
             Assert.True(form.Timer1.Enabled And form.PictureBox35.Enabled)
+            ' A feed with malformed XML (a control character) adds nothing and keeps the fields.
+            IO.File.AppendAllText(data, "4321" & vbTab & "Roto" & ChrW(1) & vbLf)
+            Follow(form, "http://foro.example/index.php?topic=4321", "Tercero")
+            Assert.Equal("Primero: Buen aporte, Gracias | Segundo: Muy bueno", Tree(form))
+            Assert.Equal("Tercero", form.tituloagregar.Text)
         End Using
     End Sub
 
@@ -67,6 +72,13 @@ Public Class FollowedPostsTests
         Using form As New principal()
             form.Show()
             Assert.Equal("Primero: Buen aporte, Gracias | Segundo: Muy bueno", Tree(form))
+            Assert.True(form.Timer1.Enabled And form.PictureBox35.Enabled)
+        End Using
+        ' A stored feed with malformed XML keeps its title alone; the others still load.
+        IO.File.AppendAllText(data, "0987" & vbTab & "Roto" & ChrW(1) & vbLf)
+        Using form As New principal()
+            form.Show()
+            Assert.Equal("Primero:  | Segundo: Muy bueno", Tree(form))
             Assert.True(form.Timer1.Enabled And form.PictureBox35.Enabled)
         End Using
     End Sub

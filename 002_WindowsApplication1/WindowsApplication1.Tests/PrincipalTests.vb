@@ -55,7 +55,7 @@ Public Class PrincipalTests
         form.usuario.Text = "ana"
         form.orden.SelectedIndex = 2
         form.categoria.SelectedIndex = 0
-        Assert.Equal({"http://foro.example/index.php?action%3Dsearch2%26search=hola+mundo&autor=ana&sort=1qasc&categoria=107"},
+        Assert.Equal({"http://foro.example/index.php?action=search2&search=hola+mundo&autor=ana&sort=1qasc&categoria=107"},
                      Opened(Sub()
                                 form.Button7.PerformClick()
                                 form.buscar.Text = "hola mundo"

@@ -125,9 +125,16 @@ Partial Public Class principal
             ' With Ignore, feeds that carry a DOCTYPE still load; the default setting,
             ' Prohibit, would throw on them.
             settings.DtdProcessing = Xml.DtdProcessing.Ignore
-            Dim reader As Xml.XmlReader = Xml.XmlReader.Create(mRssUrl, settings)
-            doc.Load(reader)
-            reader.Close()
+            Try
+                Using reader As Xml.XmlReader = Xml.XmlReader.Create(mRssUrl, settings)
+                    doc.Load(reader)
+                End Using
+            Catch ex As Exception When TypeOf ex Is Net.WebException OrElse TypeOf ex Is Xml.XmlException
+                ' An unreachable feed or one with malformed XML keeps its title with no headlines
+                ' until the next reload, and the other feeds still load.
+                TreeView1.Nodes.Add(titulo)
+                Continue For
+            End Try
             xpn = doc.CreateNavigator
             ' Only the RSS 2.0 layout matches here. A feed with any other root still gets its
             ' title node, but with no headlines under it.

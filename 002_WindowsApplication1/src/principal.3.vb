@@ -122,7 +122,7 @@ Partial Public Class principal
             With whatsearch
                 ' Example: text "hola mundo", order index 2, category index 0 and an empty author
                 ' give "...search=hola+mundo&autor=&sort=1qasc&categoria=107".
-                .StartInfo.FileName = "http://foro.example/index.php?action%3Dsearch2%26search=" + buscados2 + "&autor=" + usuariosearch + "&sort=" + orders + "&categoria=" + cat
+                .StartInfo.FileName = "http://foro.example/index.php?action=search2&search=" + buscados2 + "&autor=" + usuariosearch + "&sort=" + orders + "&categoria=" + cat
                 ' Starting a Process with an http address hands it to the shell, which opens it in
                 ' the default browser. Every link handler in this form relies on this.
                 .Start()
@@ -658,11 +658,17 @@ Partial Public Class principal
             ' Prohibit, would throw on them.
             settings.DtdProcessing = DtdProcessing.Ignore
             ' Loading the feed is a synchronous network read on the UI thread. If it fails or the
-            ' XML is malformed, the exception leaves this handler before the tree, the timer or
-            ' the lists are touched, so a failed add leaves no partial entry.
-            Using reader As XmlReader = XmlReader.Create(mRssUrl, settings)
-                xmldoc.Load(reader)
-            End Using
+            ' XML is malformed, the exclamation sound plays and this handler stops before the tree,
+            ' the timer or the lists are touched, so a failed add leaves no partial entry and both
+            ' fields keep their text.
+            Try
+                Using reader As XmlReader = XmlReader.Create(mRssUrl, settings)
+                    xmldoc.Load(reader)
+                End Using
+            Catch ex As Exception When TypeOf ex Is Net.WebException OrElse TypeOf ex Is XmlException
+                My.Computer.Audio.PlaySystemSound(System.Media.SystemSounds.Exclamation)
+                Exit Sub
+            End Try
             Dim xmlnav As XPathNavigator
             Dim xmlitr As XPathNodeIterator
             xmlnav = xmldoc.CreateNavigator()
