@@ -10,38 +10,38 @@ namespace MSHTML
         /// Runs the handler set for the bounce event, if any. Nothing is returned to the page
         /// engine, so with no handler the event passes through with no effect here.
         /// </summary>
-        public void onbounce(IHTMLEventObj a)
+        public void onbounce(IHTMLEventObj pEvtObj)
         {
             if (m_onbounceDelegate != null)
             {
-                m_onbounceDelegate(a);
+                m_onbounceDelegate(pEvtObj);
                 // This return does nothing extra, because the method ends right after the if
                 // block. It is harmless to drop, but it must never be turned into a value return
                 // while the method stays void.
                 return;
             }
         }
-        public void onfinish(IHTMLEventObj a)
+        public void onfinish(IHTMLEventObj pEvtObj)
         {
             if (m_onfinishDelegate != null)
             {
-                m_onfinishDelegate(a);
+                m_onfinishDelegate(pEvtObj);
                 return;
             }
         }
-        public void onstart(IHTMLEventObj a)
+        public void onstart(IHTMLEventObj pEvtObj)
         {
             if (m_onstartDelegate != null)
             {
-                m_onstartDelegate(a);
+                m_onstartDelegate(pEvtObj);
                 return;
             }
         }
-        public void ondragleave(IHTMLEventObj a)
+        public void ondragleave(IHTMLEventObj pEvtObj)
         {
             if (m_ondragleaveDelegate != null)
             {
-                m_ondragleaveDelegate(a);
+                m_ondragleaveDelegate(pEvtObj);
                 return;
             }
         }
@@ -50,65 +50,65 @@ namespace MSHTML
         /// the page engine. When no handler is set, the method answers false. A handler can
         /// therefore change the outcome only by being registered, never by being absent.
         /// </summary>
-        public bool ondrop(IHTMLEventObj a)
+        public bool ondrop(IHTMLEventObj pEvtObj)
         {
             if (m_ondropDelegate != null)
             {
                 // The handler's result is passed on unchanged, with no inversion or defaulting.
                 // Whatever true or false means to the engine for this event comes from the handler
                 // alone.
-                return m_ondropDelegate(a);
+                return m_ondropDelegate(pEvtObj);
             }
             // This is the fallback answer for every cancellable event on this element, including
             // drop, clipboard, activation, click, key press, drag and data-update events. If it
             // changes here, it should change for all of them, or each event's default will differ.
             return false;
         }
-        public bool onbeforecut(IHTMLEventObj a)
+        public bool onbeforecut(IHTMLEventObj pEvtObj)
         {
             if (m_onbeforecutDelegate != null)
             {
-                return m_onbeforecutDelegate(a);
+                return m_onbeforecutDelegate(pEvtObj);
             }
             return false;
         }
-        public bool oncut(IHTMLEventObj a)
+        public bool oncut(IHTMLEventObj pEvtObj)
         {
             if (m_oncutDelegate != null)
             {
-                return m_oncutDelegate(a);
+                return m_oncutDelegate(pEvtObj);
             }
             return false;
         }
-        public bool onbeforecopy(IHTMLEventObj a)
+        public bool onbeforecopy(IHTMLEventObj pEvtObj)
         {
             if (m_onbeforecopyDelegate != null)
             {
-                return m_onbeforecopyDelegate(a);
+                return m_onbeforecopyDelegate(pEvtObj);
             }
             return false;
         }
-        public bool oncopy(IHTMLEventObj a)
+        public bool oncopy(IHTMLEventObj pEvtObj)
         {
             if (m_oncopyDelegate != null)
             {
-                return m_oncopyDelegate(a);
+                return m_oncopyDelegate(pEvtObj);
             }
             return false;
         }
-        public bool onbeforepaste(IHTMLEventObj a)
+        public bool onbeforepaste(IHTMLEventObj pEvtObj)
         {
             if (m_onbeforepasteDelegate != null)
             {
-                return m_onbeforepasteDelegate(a);
+                return m_onbeforepasteDelegate(pEvtObj);
             }
             return false;
         }
-        public bool onpaste(IHTMLEventObj a)
+        public bool onpaste(IHTMLEventObj pEvtObj)
         {
             if (m_onpasteDelegate != null)
             {
-                return m_onpasteDelegate(a);
+                return m_onpasteDelegate(pEvtObj);
             }
             return false;
         }
@@ -116,11 +116,11 @@ namespace MSHTML
         /// The context menu uses the same bool path, so the no-handler answer is false, the same as
         /// every other cancellable event in this class.
         /// </summary>
-        public bool oncontextmenu(IHTMLEventObj a)
+        public bool oncontextmenu(IHTMLEventObj pEvtObj)
         {
             if (m_oncontextmenuDelegate != null)
             {
-                return m_oncontextmenuDelegate(a);
+                return m_oncontextmenuDelegate(pEvtObj);
             }
             return false;
         }
@@ -129,83 +129,83 @@ namespace MSHTML
         /// onerrorupdate and onrowexit, they cannot report an answer back, even though they belong
         /// to the same data-binding family.
         /// </summary>
-        public void onrowsdelete(IHTMLEventObj a)
+        public void onrowsdelete(IHTMLEventObj pEvtObj)
         {
             if (m_onrowsdeleteDelegate != null)
             {
-                m_onrowsdeleteDelegate(a);
+                m_onrowsdeleteDelegate(pEvtObj);
                 return;
             }
         }
-        public void onrowsinserted(IHTMLEventObj a)
+        public void onrowsinserted(IHTMLEventObj pEvtObj)
         {
             if (m_onrowsinsertedDelegate != null)
             {
-                m_onrowsinsertedDelegate(a);
+                m_onrowsinsertedDelegate(pEvtObj);
                 return;
             }
         }
-        public void oncellchange(IHTMLEventObj a)
+        public void oncellchange(IHTMLEventObj pEvtObj)
         {
             if (m_oncellchangeDelegate != null)
             {
-                m_oncellchangeDelegate(a);
+                m_oncellchangeDelegate(pEvtObj);
                 return;
             }
         }
-        public void onreadystatechange(IHTMLEventObj a)
+        public void onreadystatechange(IHTMLEventObj pEvtObj)
         {
             if (m_onreadystatechangeDelegate != null)
             {
-                m_onreadystatechangeDelegate(a);
+                m_onreadystatechangeDelegate(pEvtObj);
                 return;
             }
         }
-        public void onlayoutcomplete(IHTMLEventObj a)
+        public void onlayoutcomplete(IHTMLEventObj pEvtObj)
         {
             if (m_onlayoutcompleteDelegate != null)
             {
-                m_onlayoutcompleteDelegate(a);
+                m_onlayoutcompleteDelegate(pEvtObj);
                 return;
             }
         }
-        public void onpage(IHTMLEventObj a)
+        public void onpage(IHTMLEventObj pEvtObj)
         {
             if (m_onpageDelegate != null)
             {
-                m_onpageDelegate(a);
+                m_onpageDelegate(pEvtObj);
                 return;
             }
         }
-        public void onmouseenter(IHTMLEventObj a)
+        public void onmouseenter(IHTMLEventObj pEvtObj)
         {
             if (m_onmouseenterDelegate != null)
             {
-                m_onmouseenterDelegate(a);
+                m_onmouseenterDelegate(pEvtObj);
                 return;
             }
         }
-        public void onmouseleave(IHTMLEventObj a)
+        public void onmouseleave(IHTMLEventObj pEvtObj)
         {
             if (m_onmouseleaveDelegate != null)
             {
-                m_onmouseleaveDelegate(a);
+                m_onmouseleaveDelegate(pEvtObj);
                 return;
             }
         }
-        public void onactivate(IHTMLEventObj a)
+        public void onactivate(IHTMLEventObj pEvtObj)
         {
             if (m_onactivateDelegate != null)
             {
-                m_onactivateDelegate(a);
+                m_onactivateDelegate(pEvtObj);
                 return;
             }
         }
-        public void ondeactivate(IHTMLEventObj a)
+        public void ondeactivate(IHTMLEventObj pEvtObj)
         {
             if (m_ondeactivateDelegate != null)
             {
-                m_ondeactivateDelegate(a);
+                m_ondeactivateDelegate(pEvtObj);
                 return;
             }
         }
@@ -213,51 +213,51 @@ namespace MSHTML
         /// The before-activation events return bool, but activate, deactivate, focusin and focusout
         /// are void. Only the "before" step can answer back through this helper.
         /// </summary>
-        public bool onbeforedeactivate(IHTMLEventObj a)
+        public bool onbeforedeactivate(IHTMLEventObj pEvtObj)
         {
             if (m_onbeforedeactivateDelegate != null)
             {
-                return m_onbeforedeactivateDelegate(a);
+                return m_onbeforedeactivateDelegate(pEvtObj);
             }
             return false;
         }
-        public bool onbeforeactivate(IHTMLEventObj a)
+        public bool onbeforeactivate(IHTMLEventObj pEvtObj)
         {
             if (m_onbeforeactivateDelegate != null)
             {
-                return m_onbeforeactivateDelegate(a);
+                return m_onbeforeactivateDelegate(pEvtObj);
             }
             return false;
         }
-        public void onfocusin(IHTMLEventObj a)
+        public void onfocusin(IHTMLEventObj pEvtObj)
         {
             if (m_onfocusinDelegate != null)
             {
-                m_onfocusinDelegate(a);
+                m_onfocusinDelegate(pEvtObj);
                 return;
             }
         }
-        public void onfocusout(IHTMLEventObj a)
+        public void onfocusout(IHTMLEventObj pEvtObj)
         {
             if (m_onfocusoutDelegate != null)
             {
-                m_onfocusoutDelegate(a);
+                m_onfocusoutDelegate(pEvtObj);
                 return;
             }
         }
-        public void onmove(IHTMLEventObj a)
+        public void onmove(IHTMLEventObj pEvtObj)
         {
             if (m_onmoveDelegate != null)
             {
-                m_onmoveDelegate(a);
+                m_onmoveDelegate(pEvtObj);
                 return;
             }
         }
-        public bool oncontrolselect(IHTMLEventObj a)
+        public bool oncontrolselect(IHTMLEventObj pEvtObj)
         {
             if (m_oncontrolselectDelegate != null)
             {
-                return m_oncontrolselectDelegate(a);
+                return m_oncontrolselectDelegate(pEvtObj);
             }
             return false;
         }
@@ -266,67 +266,67 @@ namespace MSHTML
         /// onmoveend and onresizeend are void. A handler for an end event has no result to pass
         /// back.
         /// </summary>
-        public bool onmovestart(IHTMLEventObj a)
+        public bool onmovestart(IHTMLEventObj pEvtObj)
         {
             if (m_onmovestartDelegate != null)
             {
-                return m_onmovestartDelegate(a);
+                return m_onmovestartDelegate(pEvtObj);
             }
             return false;
         }
-        public void onmoveend(IHTMLEventObj a)
+        public void onmoveend(IHTMLEventObj pEvtObj)
         {
             if (m_onmoveendDelegate != null)
             {
-                m_onmoveendDelegate(a);
+                m_onmoveendDelegate(pEvtObj);
                 return;
             }
         }
-        public bool onresizestart(IHTMLEventObj a)
+        public bool onresizestart(IHTMLEventObj pEvtObj)
         {
             if (m_onresizestartDelegate != null)
             {
-                return m_onresizestartDelegate(a);
+                return m_onresizestartDelegate(pEvtObj);
             }
             return false;
         }
-        public void onresizeend(IHTMLEventObj a)
+        public void onresizeend(IHTMLEventObj pEvtObj)
         {
             if (m_onresizeendDelegate != null)
             {
-                m_onresizeendDelegate(a);
+                m_onresizeendDelegate(pEvtObj);
                 return;
             }
         }
-        public bool onmousewheel(IHTMLEventObj a)
+        public bool onmousewheel(IHTMLEventObj pEvtObj)
         {
             if (m_onmousewheelDelegate != null)
             {
-                return m_onmousewheelDelegate(a);
+                return m_onmousewheelDelegate(pEvtObj);
             }
             return false;
         }
-        public void onchange(IHTMLEventObj a)
+        public void onchange(IHTMLEventObj pEvtObj)
         {
             if (m_onchangeDelegate != null)
             {
-                m_onchangeDelegate(a);
+                m_onchangeDelegate(pEvtObj);
                 return;
             }
         }
-        public void onselect(IHTMLEventObj a)
+        public void onselect(IHTMLEventObj pEvtObj)
         {
             if (m_onselectDelegate != null)
             {
-                m_onselectDelegate(a);
+                m_onselectDelegate(pEvtObj);
                 return;
             }
         }
-        public bool onhelp(IHTMLEventObj a)
+        public bool onhelp(IHTMLEventObj pEvtObj)
         {
             if (m_onhelpDelegate != null)
             {
-                return m_onhelpDelegate(a);
+                return m_onhelpDelegate(pEvtObj);
             }
             return false;
         }
@@ -335,107 +335,107 @@ namespace MSHTML
         /// and motion events are void. Moving an event between these groups changes its signature,
         /// so it must match the shape the engine calls.
         /// </summary>
-        public bool onclick(IHTMLEventObj a)
+        public bool onclick(IHTMLEventObj pEvtObj)
         {
             if (m_onclickDelegate != null)
             {
-                return m_onclickDelegate(a);
+                return m_onclickDelegate(pEvtObj);
             }
             return false;
         }
-        public bool ondblclick(IHTMLEventObj a)
+        public bool ondblclick(IHTMLEventObj pEvtObj)
         {
             if (m_ondblclickDelegate != null)
             {
-                return m_ondblclickDelegate(a);
+                return m_ondblclickDelegate(pEvtObj);
             }
             return false;
         }
-        public bool onkeypress(IHTMLEventObj a)
+        public bool onkeypress(IHTMLEventObj pEvtObj)
         {
             if (m_onkeypressDelegate != null)
             {
-                return m_onkeypressDelegate(a);
+                return m_onkeypressDelegate(pEvtObj);
             }
             return false;
         }
-        public void onkeydown(IHTMLEventObj a)
+        public void onkeydown(IHTMLEventObj pEvtObj)
         {
             if (m_onkeydownDelegate != null)
             {
-                m_onkeydownDelegate(a);
+                m_onkeydownDelegate(pEvtObj);
                 return;
             }
         }
-        public void onkeyup(IHTMLEventObj a)
+        public void onkeyup(IHTMLEventObj pEvtObj)
         {
             if (m_onkeyupDelegate != null)
             {
-                m_onkeyupDelegate(a);
+                m_onkeyupDelegate(pEvtObj);
                 return;
             }
         }
-        public void onmouseout(IHTMLEventObj a)
+        public void onmouseout(IHTMLEventObj pEvtObj)
         {
             if (m_onmouseoutDelegate != null)
             {
-                m_onmouseoutDelegate(a);
+                m_onmouseoutDelegate(pEvtObj);
                 return;
             }
         }
-        public void onmouseover(IHTMLEventObj a)
+        public void onmouseover(IHTMLEventObj pEvtObj)
         {
             if (m_onmouseoverDelegate != null)
             {
-                m_onmouseoverDelegate(a);
+                m_onmouseoverDelegate(pEvtObj);
                 return;
             }
         }
-        public void onmousemove(IHTMLEventObj a)
+        public void onmousemove(IHTMLEventObj pEvtObj)
         {
             if (m_onmousemoveDelegate != null)
             {
-                m_onmousemoveDelegate(a);
+                m_onmousemoveDelegate(pEvtObj);
                 return;
             }
         }
-        public void onmousedown(IHTMLEventObj a)
+        public void onmousedown(IHTMLEventObj pEvtObj)
         {
             if (m_onmousedownDelegate != null)
             {
-                m_onmousedownDelegate(a);
+                m_onmousedownDelegate(pEvtObj);
                 return;
             }
         }
-        public void onmouseup(IHTMLEventObj a)
+        public void onmouseup(IHTMLEventObj pEvtObj)
         {
             if (m_onmouseupDelegate != null)
             {
-                m_onmouseupDelegate(a);
+                m_onmouseupDelegate(pEvtObj);
                 return;
             }
         }
-        public bool onselectstart(IHTMLEventObj a)
+        public bool onselectstart(IHTMLEventObj pEvtObj)
         {
             if (m_onselectstartDelegate != null)
             {
-                return m_onselectstartDelegate(a);
+                return m_onselectstartDelegate(pEvtObj);
             }
             return false;
         }
-        public void onfilterchange(IHTMLEventObj a)
+        public void onfilterchange(IHTMLEventObj pEvtObj)
         {
             if (m_onfilterchangeDelegate != null)
             {
-                m_onfilterchangeDelegate(a);
+                m_onfilterchangeDelegate(pEvtObj);
                 return;
             }
         }
-        public bool ondragstart(IHTMLEventObj a)
+        public bool ondragstart(IHTMLEventObj pEvtObj)
         {
             if (m_ondragstartDelegate != null)
             {
-                return m_ondragstartDelegate(a);
+                return m_ondragstartDelegate(pEvtObj);
             }
             return false;
         }
@@ -443,115 +443,115 @@ namespace MSHTML
         /// onbeforeupdate, onerrorupdate and onrowexit answer back. onafterupdate and onrowenter
         /// only notify.
         /// </summary>
-        public bool onbeforeupdate(IHTMLEventObj a)
+        public bool onbeforeupdate(IHTMLEventObj pEvtObj)
         {
             if (m_onbeforeupdateDelegate != null)
             {
-                return m_onbeforeupdateDelegate(a);
+                return m_onbeforeupdateDelegate(pEvtObj);
             }
             return false;
         }
-        public void onafterupdate(IHTMLEventObj a)
+        public void onafterupdate(IHTMLEventObj pEvtObj)
         {
             if (m_onafterupdateDelegate != null)
             {
-                m_onafterupdateDelegate(a);
+                m_onafterupdateDelegate(pEvtObj);
                 return;
             }
         }
-        public bool onerrorupdate(IHTMLEventObj a)
+        public bool onerrorupdate(IHTMLEventObj pEvtObj)
         {
             if (m_onerrorupdateDelegate != null)
             {
-                return m_onerrorupdateDelegate(a);
+                return m_onerrorupdateDelegate(pEvtObj);
             }
             return false;
         }
-        public bool onrowexit(IHTMLEventObj a)
+        public bool onrowexit(IHTMLEventObj pEvtObj)
         {
             if (m_onrowexitDelegate != null)
             {
-                return m_onrowexitDelegate(a);
+                return m_onrowexitDelegate(pEvtObj);
             }
             return false;
         }
-        public void onrowenter(IHTMLEventObj a)
+        public void onrowenter(IHTMLEventObj pEvtObj)
         {
             if (m_onrowenterDelegate != null)
             {
-                m_onrowenterDelegate(a);
+                m_onrowenterDelegate(pEvtObj);
                 return;
             }
         }
-        public void ondatasetchanged(IHTMLEventObj a)
+        public void ondatasetchanged(IHTMLEventObj pEvtObj)
         {
             if (m_ondatasetchangedDelegate != null)
             {
-                m_ondatasetchangedDelegate(a);
+                m_ondatasetchangedDelegate(pEvtObj);
                 return;
             }
         }
-        public void ondataavailable(IHTMLEventObj a)
+        public void ondataavailable(IHTMLEventObj pEvtObj)
         {
             if (m_ondataavailableDelegate != null)
             {
-                m_ondataavailableDelegate(a);
+                m_ondataavailableDelegate(pEvtObj);
                 return;
             }
         }
-        public void ondatasetcomplete(IHTMLEventObj a)
+        public void ondatasetcomplete(IHTMLEventObj pEvtObj)
         {
             if (m_ondatasetcompleteDelegate != null)
             {
-                m_ondatasetcompleteDelegate(a);
+                m_ondatasetcompleteDelegate(pEvtObj);
                 return;
             }
         }
-        public void onlosecapture(IHTMLEventObj a)
+        public void onlosecapture(IHTMLEventObj pEvtObj)
         {
             if (m_onlosecaptureDelegate != null)
             {
-                m_onlosecaptureDelegate(a);
+                m_onlosecaptureDelegate(pEvtObj);
                 return;
             }
         }
-        public void onpropertychange(IHTMLEventObj a)
+        public void onpropertychange(IHTMLEventObj pEvtObj)
         {
             if (m_onpropertychangeDelegate != null)
             {
-                m_onpropertychangeDelegate(a);
+                m_onpropertychangeDelegate(pEvtObj);
                 return;
             }
         }
-        public void onscroll(IHTMLEventObj a)
+        public void onscroll(IHTMLEventObj pEvtObj)
         {
             if (m_onscrollDelegate != null)
             {
-                m_onscrollDelegate(a);
+                m_onscrollDelegate(pEvtObj);
                 return;
             }
         }
-        public void onfocus(IHTMLEventObj a)
+        public void onfocus(IHTMLEventObj pEvtObj)
         {
             if (m_onfocusDelegate != null)
             {
-                m_onfocusDelegate(a);
+                m_onfocusDelegate(pEvtObj);
                 return;
             }
         }
-        public void onblur(IHTMLEventObj a)
+        public void onblur(IHTMLEventObj pEvtObj)
         {
             if (m_onblurDelegate != null)
             {
-                m_onblurDelegate(a);
+                m_onblurDelegate(pEvtObj);
                 return;
             }
         }
-        public void onresize(IHTMLEventObj a)
+        public void onresize(IHTMLEventObj pEvtObj)
         {
             if (m_onresizeDelegate != null)
             {
-                m_onresizeDelegate(a);
+                m_onresizeDelegate(pEvtObj);
                 return;
             }
         }
@@ -559,35 +559,35 @@ namespace MSHTML
         /// ondrag, ondragenter, ondragover, ondragstart and ondrop answer back, while ondragend and
         /// ondragleave are void. With no handler, every answering drag event yields false.
         /// </summary>
-        public bool ondrag(IHTMLEventObj a)
+        public bool ondrag(IHTMLEventObj pEvtObj)
         {
             if (m_ondragDelegate != null)
             {
-                return m_ondragDelegate(a);
+                return m_ondragDelegate(pEvtObj);
             }
             return false;
         }
-        public void ondragend(IHTMLEventObj a)
+        public void ondragend(IHTMLEventObj pEvtObj)
         {
             if (m_ondragendDelegate != null)
             {
-                m_ondragendDelegate(a);
+                m_ondragendDelegate(pEvtObj);
                 return;
             }
         }
-        public bool ondragenter(IHTMLEventObj a)
+        public bool ondragenter(IHTMLEventObj pEvtObj)
         {
             if (m_ondragenterDelegate != null)
             {
-                return m_ondragenterDelegate(a);
+                return m_ondragenterDelegate(pEvtObj);
             }
             return false;
         }
-        public bool ondragover(IHTMLEventObj a)
+        public bool ondragover(IHTMLEventObj pEvtObj)
         {
             if (m_ondragoverDelegate != null)
             {
-                return m_ondragoverDelegate(a);
+                return m_ondragoverDelegate(pEvtObj);
             }
             return false;
         }
