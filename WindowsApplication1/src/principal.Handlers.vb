@@ -463,10 +463,9 @@ Partial Public Class principal
             End If
         Else
             Dim salir As String
-            ' MsgBox returns a MsgBoxResult that is stored as text. OK is 1 and Cancel is 2, so
-            ' only OK logs out.
+            ' MsgBox returns a MsgBoxResult that is stored as text. Only OK logs out.
             salir = MsgBox("¿Realmente deseas salir?", MsgBoxStyle.OkCancel, "Panel de Usuario")
-            If salir = 1 Then
+            If salir = MsgBoxResult.Ok Then
                 menusuariouser.Text = "Ingresar"
                 menusuariouser.ForeColor = Color.DarkBlue
                 menuser = True
